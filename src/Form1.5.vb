@@ -27,6 +27,33 @@ Partial Public Class Form1
     ''' nedtællingsintervalspiller loses 1 on each tick of the per-turn countdown.
     ''' </summary>
     Dim nedtællingsintervalspiller As Integer
+    Dim tal As Integer
+    Dim opgavetal As Integer
+    Dim opgavetype As Integer
+    Dim hint As Integer
+    Dim talslut As Integer
+    Dim talelleropgavetal As Integer
+    Dim korrektudfyldt As Integer
+    Dim antalspillere As Integer
+    Dim nedtællingsintervalførstegang As Integer
+    Dim spiller1min As Integer
+    Dim spiller2min As Integer
+    Dim spiller3min As Integer
+    Dim spiller4min As Integer
+    Dim spiller1maks As Integer
+    Dim spiller2maks As Integer
+    Dim spiller3maks As Integer
+    Dim spiller4maks As Integer
+    Dim spiller1strike As Integer
+    Dim spiller2strike As Integer
+    Dim spiller3strike As Integer
+    Dim spiller4strike As Integer
+    Dim spiller1rigtig As Integer
+    Dim spiller2rigtig As Integer
+    Dim spiller3rigtig As Integer
+    Dim spiller4rigtig As Integer
+    Dim talomvendt As String
+    Dim opgavetalomvendt As String
 
     Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
     Friend WithEvents Timerspillet As System.Windows.Forms.Timer

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' carrying setting. It then scores the task and lays it out. Every draw loop repeats until its
     ''' rule holds, so settings that no pair of numbers can satisfy keep the click from returning.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim score As Integer
         Dim Loopindex As Integer
 

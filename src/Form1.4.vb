@@ -5,7 +5,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox16_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ComboBox16_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox16.SelectedIndexChanged
         ' The chosen player count shows one panel per player, starting at Panel2, and sets
         ' spillermaks. spillermaks decides how many score labels are refreshed after each answer.
         ' Any item other than "1" to "4" leaves the panels and spillermaks as they were.
@@ -55,7 +55,7 @@ Partial Public Class Form1
     ''' Ends the current task. It locks input, stops the timer, scores the answer for the player
     ''' whose turn it is, and then shows the correct answer.
     ''' </summary>
-    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
         ' Hiding this button and disabling Button9 to Button19, which include the digit buttons,
         ' keeps the answer from being submitted again or changed after it has been scored.
         Button8.Visible = False
@@ -550,7 +550,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) 'Denne knap svare for 1 knappen eller også ligges der 1 til i starten af nummeret.
+    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles Button9.Click 'Denne knap svare for 1 knappen eller også ligges der 1 til i starten af nummeret.
         ' RadioButton1 appends the digit and RadioButton2 puts it in front, so the answer can be
         ' typed from either end. If neither is checked, execution falls through to label 1 and
         ' appends.
@@ -588,7 +588,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Works like Button9 for the digit 2, with its own sound.
     ''' </summary>
-    Private Sub Button10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click
         If RadioButton1.Checked Then
             GoTo 1
         End If
@@ -619,7 +619,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Works like Button9 for the digit 3, with its own sound.
     ''' </summary>
-    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
         If RadioButton1.Checked Then
             GoTo 1
         End If
@@ -650,7 +650,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Works like Button9 for the digit 4, with its own sound.
     ''' </summary>
-    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
         If RadioButton1.Checked Then
             GoTo 1
         End If
@@ -682,7 +682,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Works like Button9 for the digit 5, with its own sound.
     ''' </summary>
-    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
         If RadioButton1.Checked Then
             GoTo 1
         End If
@@ -713,7 +713,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Works like Button9 for the digit 6, with its own sound.
     ''' </summary>
-    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
         If RadioButton1.Checked Then
             GoTo 1
         End If
@@ -744,7 +744,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Works like Button9 for the digit 7, with its own sound.
     ''' </summary>
-    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs) Handles Button15.Click
         If RadioButton1.Checked Then
             GoTo 1
         End If
@@ -775,7 +775,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Works like Button9 for the digit 8, with its own sound.
     ''' </summary>
-    Private Sub Button16_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click
         If RadioButton1.Checked Then
             GoTo 1
         End If
@@ -806,7 +806,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Works like Button9 for the digit 9, with its own sound.
     ''' </summary>
-    Private Sub Button17_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button17_Click(sender As System.Object, e As System.EventArgs) Handles Button17.Click
         If RadioButton1.Checked Then
             GoTo 1
         End If

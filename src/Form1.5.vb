@@ -84,7 +84,7 @@ Partial Public Class Form1
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents Label61 As System.Windows.Forms.Label
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         ' vi vil gerne fyldte tallene ud til èt eller to decimaler, hvis det ikke allerede er
         If RadioButton1.Checked OrElse Not RadioButton2.Checked Then
             ' If only RadioButton2 is checked, the zero goes in front, so "12" becomes "012". In
@@ -109,7 +109,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         TextBox1.Text = ""
     End Sub
 
@@ -121,7 +121,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' The Enter character code 13 equals the Keys.Enter value, so this compares a character
         ' with a key code.
         If Asc(e.KeyChar) = Keys.Enter Then
@@ -131,7 +131,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerspillet.Tick
         ' The display counts down to 1 and the tick that would reach 0 ends the game instead.
         ' Starting at 3, it shows 2, then 1, then "TID" on the third tick.
         If nedtællingsinterval > 1 Then
@@ -141,7 +141,7 @@ Partial Public Class Form1
             Label10.Text = Str(nedtællingsinterval)
 
         Else
-            ' This stops Timerspillet, not the timer whose tick this is.
+            ' Timerspillet is this tick's own timer: stopping it ends the game time.
             Timerspillet.Stop()
             Label10.Text = "TID"
             Label9.Text = ""
@@ -170,7 +170,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Timer1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' This tests the value about to be shown, so the label moves before the new text appears.
         ' Single digits sit at X=11 and two or more digits at X=5. When the count ends, 1 - 1 = 0
         ' places "TID" at X=11.

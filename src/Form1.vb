@@ -21,7 +21,7 @@ Partial Public Class Form1
   Friend WithEvents Panel15 As System.Windows.Forms.Panel
   Friend WithEvents Label59 As System.Windows.Forms.Label
 
-  Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
     ' spillermaks is set before the check below. This way a player count picked before the game
     ' type is still recorded.
     If ComboBox1.Text = "1 spiller" Then spillermaks = 1
@@ -76,7 +76,7 @@ Partial Public Class Form1
   Private Sub Button6_Mouseleave(ByVal sender As System.Object, ByVal e As System.EventArgs)
   End Sub
 
-  Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
     'Tømmer for først ....
 
     nedtællingsintervalførstegang = 0 'Skal sættes til nul for ellers fortsætter det
@@ -319,7 +319,7 @@ Partial Public Class Form1
     Label59.Text = ""
   End Sub
 
-  Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
     While (1) = 1
       ' Same draw as at load: 10 sets nothing and is redrawn, and three of the nine values give
       ' the same tip. Exit While lets the rest of this handler run.
@@ -427,7 +427,7 @@ Partial Public Class Form1
   Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
   End Sub
 
-  Private Sub ComboBox10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub ComboBox10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox10.SelectedIndexChanged
     ' This is the same check as for ComboBox1. Whichever of the two boxes is filled in last opens
     ' the player panels.
     If ComboBox10.Text = "Vælg spiltype" Or ComboBox1.Text = "Vælg antal spillere" Then Exit Sub

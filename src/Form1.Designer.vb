@@ -861,7 +861,6 @@ Partial Public Class Form1
     '
     'ShapeContainer2
     '
-    Me.ShapeContainer2.Dock = System.Windows.Forms.DockStyle.Fill
     Me.ShapeContainer2.Location = New System.Drawing.Point(0, 0)
     Me.ShapeContainer2.Name = "ShapeContainer2"
     '

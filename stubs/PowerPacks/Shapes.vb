@@ -1,24 +1,33 @@
 ' Stand-in for Visual Basic PowerPacks' ShapeContainer and LineShape, which can't be had here.
-' It holds only what Regnemaskinen calls: a container that draws its visible lines, and lines
-' whose ends and visibility redraw the container when they change.
+' It holds only what Regnemaskinen calls: a container that draws its visible lines on its parent,
+' and lines whose ends and visibility redraw them when they change.
 
 ''' <summary>
-''' A control that draws the line shapes it holds and passes a click on a line to that line.
+''' A control that draws the visible line shapes it holds on its parent, under the parent's other
+''' controls, and passes a click on a line to that line. It takes no room of its own.
 ''' </summary>
 Public Class ShapeContainer
     Inherits Control
 
     Public ReadOnly Property Shapes As New List(Of LineShape)
 
-    Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        MyBase.OnPaint(e)
+    Protected Overrides Sub OnParentChanged(e As EventArgs)
+        MyBase.OnParentChanged(e)
+        AddHandler Parent.Paint, AddressOf DrawLines
+        AddHandler Parent.MouseClick, AddressOf ClickLines
+    End Sub
+
+    Friend Sub Redraw()
+        If Parent IsNot Nothing Then Parent.Invalidate()
+    End Sub
+
+    Private Sub DrawLines(sender As Object, e As PaintEventArgs)
         For Each line In Shapes
             If line.Visible Then e.Graphics.DrawLine(Pens.Black, line.X1, line.Y1, line.X2, line.Y2)
         Next
     End Sub
 
-    Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
-        MyBase.OnMouseClick(e)
+    Private Sub ClickLines(sender As Object, e As MouseEventArgs)
         For Each line In Shapes
             Dim area = Rectangle.FromLTRB(Math.Min(line.X1, line.X2), Math.Min(line.Y1, line.Y2), Math.Max(line.X1, line.X2), Math.Max(line.Y1, line.Y2))
             area.Inflate(2, 2)
@@ -48,7 +57,7 @@ Public Class LineShape
         End Get
         Set(value As Integer)
             x1Value = value
-            container.Invalidate()
+            container.Redraw()
         End Set
     End Property
 
@@ -58,7 +67,7 @@ Public Class LineShape
         End Get
         Set(value As Integer)
             y1Value = value
-            container.Invalidate()
+            container.Redraw()
         End Set
     End Property
 
@@ -68,7 +77,7 @@ Public Class LineShape
         End Get
         Set(value As Integer)
             x2Value = value
-            container.Invalidate()
+            container.Redraw()
         End Set
     End Property
 
@@ -78,7 +87,7 @@ Public Class LineShape
         End Get
         Set(value As Integer)
             y2Value = value
-            container.Invalidate()
+            container.Redraw()
         End Set
     End Property
 
@@ -88,7 +97,7 @@ Public Class LineShape
         End Get
         Set(value As Boolean)
             visibleValue = value
-            container.Invalidate()
+            container.Redraw()
         End Set
     End Property
 

@@ -802,8 +802,10 @@ Partial Public Class Form1
     Me.Panel11.Size = New System.Drawing.Size(580, 330)
     '
     Me.Panel11.Controls.Add(Me.Label29)
-    Me.Panel11.Controls.Add(Me.Label30)
     Me.Panel11.Controls.Add(Me.Label31)
+    'Mono stacks the controls in the order they are added, and the operator must stand over the
+    'leading space of the number after it.
+    Me.Panel11.Controls.Add(Me.Label30)
     Me.Panel11.Controls.Add(Me.TextBox1)
     Me.Panel11.Controls.Add(Me.PictureBox5)
     Me.Panel11.Controls.Add(Me.Panel13)

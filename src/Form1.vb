@@ -306,6 +306,7 @@ Partial Public Class Form1
     Label10.Text = ""
     Label9.Text = "min. tilbage"
     Button1.Enabled = True
+    Button8.Enabled = True
     Label61.Text = ""
     Label56.Text = "0"
     ' This runs after the ComboBox15 lines, so TextBox1 ends hidden here whatever answer mode was

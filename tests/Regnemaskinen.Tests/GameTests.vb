@@ -133,7 +133,7 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Sub TheGameTimeCountsMinutesAndThenStopsEveryInput()
+    Sub TheGameTimeCountsMinutesAndThenStopsEveryInputUntilANewGame()
         Dim form = StartGame("Rigtig/Forkert", "+", "1-10")
         form.ComboBox17.SelectedItem = "2 min."
         form.Button1.PerformClick()
@@ -144,6 +144,10 @@ Public Class GameTests
         Assert.Equal("TID", form.Label10.Text)
         Assert.False(form.Timerspillet.Enabled)
         Assert.All(Of Control)({form.Button1, form.Button8, form.TextBox1, form.Button9, form.Button18, form.Button19}, Sub(c) Assert.False(c.Enabled))
+        form.Button7.PerformClick()
+        form.Button6.PerformClick()
+        form.Button1.PerformClick()
+        Assert.True(form.Button8.Enabled And form.TextBox1.Enabled And form.Button9.Enabled)
         form.Close()
     End Sub
 

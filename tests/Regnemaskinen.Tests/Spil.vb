@@ -16,7 +16,8 @@ Friend Module Spil
     End Function
 
     ''' <summary>
-    ''' Chooses the game type and one player with the given operations and range, then clicks Start.
+    ''' Chooses the game type and the players, each with the given operations and range, then clicks
+    ''' Start.
     ''' </summary>
     Function StartGame(mode As String, operations As String, range As String, Optional players As Integer = 1) As Form1
         Dim form = OpenForm()

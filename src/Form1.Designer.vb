@@ -802,10 +802,8 @@ Partial Public Class Form1
     Me.Panel11.Size = New System.Drawing.Size(580, 330)
     '
     Me.Panel11.Controls.Add(Me.Label29)
-    Me.Panel11.Controls.Add(Me.Label31)
-    'Mono stacks the controls in the order they are added, and the operator must stand over the
-    'leading space of the number after it.
     Me.Panel11.Controls.Add(Me.Label30)
+    Me.Panel11.Controls.Add(Me.Label31)
     Me.Panel11.Controls.Add(Me.TextBox1)
     Me.Panel11.Controls.Add(Me.PictureBox5)
     Me.Panel11.Controls.Add(Me.Panel13)
@@ -816,6 +814,7 @@ Partial Public Class Form1
     Me.Label29.Font = New System.Drawing.Font("Microsoft Sans Serif", 36!)
     Me.Label29.Location = New System.Drawing.Point(300, 40)
     Me.Label29.Name = "Label29"
+    Me.Label29.Text = "Label29"
     '
     'Label30
     '
@@ -823,6 +822,7 @@ Partial Public Class Form1
     Me.Label30.Font = New System.Drawing.Font("Microsoft Sans Serif", 36!)
     Me.Label30.Location = New System.Drawing.Point(220, 40)
     Me.Label30.Name = "Label30"
+    Me.Label30.Text = "Label30"
     '
     'Label31
     '
@@ -830,6 +830,7 @@ Partial Public Class Form1
     Me.Label31.Font = New System.Drawing.Font("Microsoft Sans Serif", 36!)
     Me.Label31.Location = New System.Drawing.Point(400, 40)
     Me.Label31.Name = "Label31"
+    Me.Label31.Text = "Label31"
     '
     'TextBox1
     '

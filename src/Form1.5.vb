@@ -143,6 +143,8 @@ Partial Public Class Form1
         Else
             ' Timerspillet is this tick's own timer: stopping it ends the game time.
             Timerspillet.Stop()
+            ' The turn countdown stops as well, so no turn runs out after the game has ended.
+            Timer1.Stop()
             Label10.Text = "TID"
             Label9.Text = ""
             ' Every input is disabled, so no answer can be entered after time runs out.

@@ -136,18 +136,19 @@ Public Class GameTests
     Sub TheGameTimeCountsMinutesAndThenStopsEveryInputUntilANewGame()
         Dim form = StartGame("Rigtig/Forkert", "+", "1-10")
         form.ComboBox17.SelectedItem = "2 min."
+        form.ComboBox3.SelectedItem = "60 sek."
         form.Button1.PerformClick()
         Assert.Equal(" 2", form.Label10.Text)
         Tick(form.Timerspillet)
         Assert.Equal(" 1", form.Label10.Text)
         Assert.Equal(1, ClosingBoxes("SLUT", Sub() Tick(form.Timerspillet)))
         Assert.Equal("TID", form.Label10.Text)
-        Assert.False(form.Timerspillet.Enabled)
+        Assert.False(form.Timerspillet.Enabled Or form.Timer1.Enabled)
         Assert.All(Of Control)({form.Button1, form.Button8, form.TextBox1, form.Button9, form.Button18, form.Button19}, Sub(c) Assert.False(c.Enabled))
         form.Button7.PerformClick()
         form.Button6.PerformClick()
         form.Button1.PerformClick()
-        Assert.True(form.Button8.Enabled And form.TextBox1.Enabled And form.Button9.Enabled)
+        Assert.True(form.Button8.Enabled And form.TextBox1.Enabled And form.Button9.Enabled And form.Timer1.Enabled)
         form.Close()
     End Sub
 

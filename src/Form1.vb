@@ -110,20 +110,21 @@ Partial Public Class Form1
     ' chosen.
     If korrektudfyldt = 1 Then Exit Sub
     If spillermaks = 1 Then
-      ' Each player must leave the placeholder range: players 1 to 4 use ComboBox2, 5, 8 and 13.
-      If ComboBox2.Text = "Vælg talområde" Then Exit Sub
+      ' Each player's range must start above 0, as a 0 gives division tasks by 0. Val reads the
+      ' placeholder and an empty box as 0 too. Players 1 to 4 use ComboBox2, 5, 8 and 13.
+      If Val(ComboBox2.Text) = 0 Then Exit Sub
       End If
 
     If spillermaks = 2 Then
-      If ComboBox2.Text = "Vælg talområde" Or ComboBox5.Text = "Vælg talområde" Then Exit Sub
+      If Val(ComboBox2.Text) = 0 Or Val(ComboBox5.Text) = 0 Then Exit Sub
       End If
 
     If spillermaks = 3 Then
-      If ComboBox2.Text = "Vælg talområde" Or ComboBox5.Text = "Vælg talområde" Or ComboBox8.Text = "Vælg talområde" Then Exit Sub
+      If Val(ComboBox2.Text) = 0 Or Val(ComboBox5.Text) = 0 Or Val(ComboBox8.Text) = 0 Then Exit Sub
       End If
 
     If spillermaks = 4 Then
-      If ComboBox2.Text = "Vælg talområde" Or ComboBox5.Text = "Vælg talområde" Or ComboBox8.Text = "Vælg talområde" Or ComboBox13.Text = "Vælg talområde" Then Exit Sub
+      If Val(ComboBox2.Text) = 0 Or Val(ComboBox5.Text) = 0 Or Val(ComboBox8.Text) = 0 Or Val(ComboBox13.Text) = 0 Then Exit Sub
       End If
 
     'Gør synlig

@@ -38,6 +38,9 @@ Public Class SetupTests
         form.ComboBox5.Text = "Vælg talområde"
         form.Button6.PerformClick()
         Assert.True(form.Panel6.Visible)
+        form.ComboBox5.Text = ""
+        form.Button6.PerformClick()
+        Assert.True(form.Panel6.Visible)
         form.ComboBox5.SelectedItem = "2"
         form.Button6.PerformClick()
         Assert.False(form.Panel6.Visible)

@@ -131,7 +131,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerspillet.Tick
+    Private Sub Timerspillet_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerspillet.Tick
         ' The display counts down to 1 and the tick that would reach 0 ends the game instead.
         ' Starting at 3, it shows 2, then 1, then "TID" on the third tick.
         If nedtællingsinterval > 1 Then
@@ -172,7 +172,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Timer1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' This tests the value about to be shown, so the label moves before the new text appears.
         ' Single digits sit at X=11 and two or more digits at X=5. When the count ends, 1 - 1 = 0
         ' places "TID" at X=11.

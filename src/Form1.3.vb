@@ -1464,7 +1464,7 @@ Opgavee:
 
             ' X = 480 - Width puts each number's right edge at 480, so the ones digits sit in one
             ' column. Example: a label 90 wide starts at 390.
-            SidsteLabelpos.X = 480 - Val(Label29.Width)
+            SidsteLabelpos.X = 480 - Label29.Width
             SidsteLabelpos.Y = 30
             Label29.Location = SidsteLabelpos
 
@@ -1474,7 +1474,7 @@ Opgavee:
 
             ' Label31 holds Str(opgavetal) with its leading space, while Label29 holds tal without
             ' one. Each is aligned by its own width.
-            SidsteLabelpos.X = 480 - Val(Label31.Width)
+            SidsteLabelpos.X = 480 - Label31.Width
             SidsteLabelpos.Y = 100
             Label31.Location = SidsteLabelpos
 
@@ -1543,7 +1543,7 @@ lodret:
 
             End If
 
-            SidsteLabelpos.X = 480 - Val(Label29.Width)
+            SidsteLabelpos.X = 480 - Label29.Width
             SidsteLabelpos.Y = 30
             Label29.Location = SidsteLabelpos
 
@@ -1551,7 +1551,7 @@ lodret:
             SidsteLabelpos.Y = 100
             Label30.Location = SidsteLabelpos
 
-            SidsteLabelpos.X = 480 - Val(Label31.Width)
+            SidsteLabelpos.X = 480 - Label31.Width
             SidsteLabelpos.Y = 100
             Label31.Location = SidsteLabelpos
 

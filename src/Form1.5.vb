@@ -179,11 +179,11 @@ Partial Public Class Form1
         If (nedtællingsintervalspiller - 1) < 10 Then
             placering.X = 11
             placering.Y = 25
-            Label61.Location() = placering
+            Label61.Location = placering
         Else
             placering.X = 5
             placering.Y = 25
-            Label61.Location() = placering
+            Label61.Location = placering
         End If
 
 

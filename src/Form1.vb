@@ -322,7 +322,7 @@ Partial Public Class Form1
   End Sub
 
   Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-    While (1) = 1
+    While True
       ' Same draw as at load: 10 sets nothing and is redrawn, and three of the nine values give
       ' the same tip. Exit While lets the rest of this handler run.
       hint = Int(10 * Rnd() + 1)
@@ -401,7 +401,7 @@ Partial Public Class Form1
     Button7.Visible = False
     ' Int(10 * Rnd() + 1) yields 1 to 10. Only 1 to 9 set a tip, so a 10 loops and draws again.
     ' Tips 7 to 9 are the same text, so that one comes up 3 times in 9.
-    While (1) = 1
+    While True
       hint = Int(10 * Rnd() + 1)
       If hint = 1 Then RichTextBox4.Text = "Hint: Du kan øve dig på tabellerne ved at vælge f.eks. talområdet 4 eller 2-3 og derefter vælge gange. Så øver du kun 4 tabellen eller 2 og 3 tabellen."
       ' These Exit Sub lines end Form1_Load, so any setup added after this loop would never run.
